@@ -34,7 +34,6 @@ Public Class Form1
             txtFahrenheit.Focus()
 
         ElseIf celcius = True Then
-            ' Val's Double is rounded to Integer here, so 36.6 converts as 37.
             answer = CelTOFaHr(Val(txtCelcius.Text))
             lblAnswer.Text = txtCelcius.Text & " deg C = " & answer & " deg Far"
             'output goes to label
@@ -47,14 +46,14 @@ Public Class Form1
 
     End Sub
 
-    Function CelTOFaHr(ByVal Celcius As Integer) As Single
+    Function CelTOFaHr(ByVal Celcius As Double) As Single
         Dim Fahr As Single
         Fahr = 1.8 * Celcius + 32
 
         Return Fahr
     End Function
 
-    Function FahrToCel(ByVal Fahr As Integer) As Single
+    Function FahrToCel(ByVal Fahr As Double) As Single
         Dim Celcius As Single
 
         ' 5 / 9 is floating division, so 212 gives 100.

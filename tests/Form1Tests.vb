@@ -40,6 +40,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CalculateConvertsCelciusToFahrenheit()
+        Click("btnCtoF")
+        Find("txtCelcius").Text = "36.6"
+        Click("btnCalculate")
+        Assert.Equal("36.6 deg C = 97.88 deg Far", Find("lblAnswer").Text)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CalculateConvertsFahrenheitToCelcius()
+        Click("btnFtoC")
+        Find("txtFahrenheit").Text = "98.6"
+        Click("btnCalculate")
+        Assert.Equal("98.6 deg Far = 37 deg C", Find("lblAnswer").Text)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub ClearEmptiesAndDisablesTheBoxes()
         Click("btnCtoF")
         Click("btnFtoC")
