@@ -4,6 +4,7 @@ Imports Xunit
 ' Drives the program's own Form1 as a user does. Mono's Windows Forms wants one thread, so every
 ' form test stays in this one class, which xunit runs one test at a time.
 Public Class Form1Tests
+    Implements IDisposable
 
     Private ReadOnly form As New Form1
 
@@ -19,58 +20,51 @@ Public Class Form1Tests
         CType(Find(name), Button).PerformClick()
     End Sub
 
+    ' Activate a direction, type the value into its box, click Calculate Conversion; the label's text.
+    Private Function Calculate(ByVal activate As String, ByVal box As String, ByVal value As String) As String
+        Click(activate)
+        Find(box).Text = value
+        Click("btnCalculate")
+        Return Find("lblAnswer").Text
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Close()
+    End Sub
+
     <Fact>
     Public Sub CalculateClearsAndFocusesABoxOutOfRange()
-        Click("btnCtoF")
+        Assert.Equal("", Calculate("btnCtoF", "txtCelcius", "250"))
         Assert.True(Find("GroupBox1").Enabled)
-        Find("txtCelcius").Text = "250"
-        Click("btnCalculate")
         Assert.Equal("", Find("txtCelcius").Text)
         Assert.True(Find("txtCelcius").Focused)
-        Assert.Equal("", Find("lblAnswer").Text)
 
-        Click("btnFtoC")
+        Assert.Equal("", Calculate("btnFtoC", "txtFahrenheit", "-300"))
         Assert.True(Find("GroupBox2").Enabled)
-        Find("txtFahrenheit").Text = "-300"
-        Click("btnCalculate")
         Assert.Equal("", Find("txtFahrenheit").Text)
         Assert.True(Find("txtFahrenheit").Focused)
-        Assert.Equal("", Find("lblAnswer").Text)
-        form.Close()
     End Sub
 
     <Fact>
     Public Sub CalculateConvertsCelciusToFahrenheit()
-        Click("btnCtoF")
-        Find("txtCelcius").Text = "36.6"
-        Click("btnCalculate")
-        Assert.Equal("36.6 deg C = 97.88 deg Far", Find("lblAnswer").Text)
-        form.Close()
+        Assert.Equal("36.6 deg C = 97.88 deg Far", Calculate("btnCtoF", "txtCelcius", "36.6"))
     End Sub
 
     <Fact>
     Public Sub CalculateConvertsFahrenheitToCelcius()
-        Click("btnFtoC")
-        Find("txtFahrenheit").Text = "98.6"
-        Click("btnCalculate")
-        Assert.Equal("98.6 deg Far = 37 deg C", Find("lblAnswer").Text)
-        form.Close()
+        Assert.Equal("98.6 deg Far = 37 deg C", Calculate("btnFtoC", "txtFahrenheit", "98.6"))
     End Sub
 
     <Fact>
     Public Sub ClearEmptiesAndDisablesTheBoxes()
-        Click("btnCtoF")
-        Click("btnFtoC")
-        Find("txtCelcius").Text = "10"
-        Find("txtFahrenheit").Text = "50"
-        Click("btnCalculate")
+        Calculate("btnCtoF", "txtCelcius", "10")
+        Calculate("btnFtoC", "txtFahrenheit", "50")
         Click("btnClear")
         Assert.Equal("", Find("lblAnswer").Text)
         Assert.Equal("", Find("txtCelcius").Text)
         Assert.Equal("", Find("txtFahrenheit").Text)
         Assert.False(Find("GroupBox1").Enabled)
         Assert.False(Find("GroupBox2").Enabled)
-        form.Close()
     End Sub
 
     <Fact>
