@@ -34,7 +34,7 @@ Public Class Form1
             txtFahrenheit.Focus()
 
         ElseIf celcius = True Then
-            answer = CelTOFaHr(Val(txtCelcius.Text))
+            answer = CelToFahr(Val(txtCelcius.Text))
             lblAnswer.Text = txtCelcius.Text & " deg C = " & answer & " deg Far"
             'output goes to label
 
@@ -46,7 +46,7 @@ Public Class Form1
 
     End Sub
 
-    Function CelTOFaHr(ByVal Celcius As Double) As Single
+    Function CelToFahr(ByVal Celcius As Double) As Single
         Dim Fahr As Single
         Fahr = 1.8 * Celcius + 32
 
