@@ -47,19 +47,12 @@ Public Class Form1
     End Sub
 
     Function CelToFahr(ByVal Celcius As Double) As Single
-        Dim Fahr As Single
-        Fahr = 1.8 * Celcius + 32
-
-        Return Fahr
+        Return 1.8 * Celcius + 32
     End Function
 
     Function FahrToCel(ByVal Fahr As Double) As Single
-        Dim Celcius As Single
-
         ' 5 / 9 is floating division, so 212 gives 100.
-        Celcius = (Fahr - 32) * (5 / 9)
-
-        Return Celcius
+        Return (Fahr - 32) * (5 / 9)
 
     End Function
 
